@@ -1,0 +1,13 @@
+Public Class Form1
+
+    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Button1.Text = "成績表"
+        ' Form5 sets Opacity back to 100 once a key or the trial is chosen.
+        Me.Opacity = 0
+        Form5.Show(Me)
+    End Sub
+
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        Form3.Show()
+    End Sub
+End Class
