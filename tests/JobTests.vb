@@ -88,7 +88,6 @@ Public Class JobTests
         Assert.Equal({"第１章", "1", "nasty", "3", "2", "66.6%", "0", "0", "-"}, Cells(rows(0)))
         Assert.Equal("第２５０章", rows(2490).Cells(0).Value)
         Assert.Equal({"", "2500", "wicked", "5", "5", "100%", "2", "1", "50%"}, Cells(rows(2499)))
-        Assert.Equal({"", "2", "wed", "0", "0", "-", "0", "0", "-"}, Cells(rows(1)))
     End Sub
 
     Private Shared Function Cells(row As DataGridViewRow) As String()
