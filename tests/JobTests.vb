@@ -20,6 +20,13 @@ Public Class JobTests
         Assert.Equal(0.0, My.MyProject.Forms.Form1.Opacity)
         Assert.True(My.MyProject.Forms.Form5.Visible)
         Assert.Equal("試用版", My.MyProject.Forms.Form5.Button3.Text)
+        ' The window manager hands the focus to Form1 as it is shown; keys must still reach Form5.
+        For n As Integer = 1 To 100
+            If My.MyProject.Forms.Form5.ContainsFocus Then Exit For
+            Application.DoEvents()
+            System.Threading.Thread.Sleep(50)
+        Next
+        Assert.True(My.MyProject.Forms.Form5.TextBox1.Focused)
     End Sub
 
     <Fact>
