@@ -5162,16 +5162,16 @@ Public Class Form3
                 ' Non-numeric text in a field throws the same way, and nothing in this class
                 ' catches it. If the string ends inside a field, the shorter remainder is
                 ' converted without error.
-                soushutu(CType(i - 1, Integer) * 10 + j) = CType(Mid(My.Settings.datstring, CType(i - 1, Integer) * 100 + CType(j - 1, Integer) * 10 + 1, 3), Integer)
+                soushutu((i - 1) * 10 + j) = CType(Mid(My.Settings.datstring, (i - 1) * 100 + (j - 1) * 10 + 1, 3), Integer)
                 ' Total correct is characters 4 to 6 of the record (234 to 236 in the index-24
                 ' example).
-                sousei(CType(i - 1, Integer) * 10 + j) = CType(Mid(My.Settings.datstring, CType(i - 1, Integer) * 100 + CType(j - 1, Integer) * 10 + 4, 3), Integer)
+                sousei((i - 1) * 10 + j) = CType(Mid(My.Settings.datstring, (i - 1) * 100 + (j - 1) * 10 + 4, 3), Integer)
                 ' Recent asked is characters 7 and 8 of the record (237 to 238 for index 24). It
                 ' is only two digits wide, so this format cannot carry more than 99.
-                shutu(CType(i - 1, Integer) * 10 + j) = CType(Mid(My.Settings.datstring, CType(i - 1, Integer) * 100 + CType(j - 1, Integer) * 10 + 7, 2), Integer)
+                shutu((i - 1) * 10 + j) = CType(Mid(My.Settings.datstring, (i - 1) * 100 + (j - 1) * 10 + 7, 2), Integer)
                 ' Recent correct is characters 9 and 10, the last of the record (239 to 240 for
                 ' index 24). The next word's record begins right after, so index 25 starts at 241.
-                sei(CType(i - 1, Integer) * 10 + j) = CType(Mid(My.Settings.datstring, CType(i - 1, Integer) * 100 + CType(j - 1, Integer) * 10 + 9, 2), Integer)
+                sei((i - 1) * 10 + j) = CType(Mid(My.Settings.datstring, (i - 1) * 100 + (j - 1) * 10 + 9, 2), Integer)
 
                 j = j + 1
             Loop Until j = 11
