@@ -5070,7 +5070,7 @@ Public Class Form3
                     ' feed, so a reader that splits only on line feeds sees the whole file as one
                     ' line. There are four zero fields per word, the same number of counts
                     ' readdata takes for each word.
-                    writer.Write("" & 0 & "," & 0 & "," & 0 & "," & 0 & vbCr)
+                    writer.Write(0 & "," & 0 & "," & 0 & "," & 0 & vbCr)
                     i = i + 1
                 Loop Until i = 2500 + 1
             End Using
