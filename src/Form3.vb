@@ -13,7 +13,7 @@ Public Class Form3
     ''' <summary>
     ''' The working directory captured in Form3_Load. It stays Nothing until this form has loaded.
     ''' </summary>
-    Public str As String
+    Public dirname As String
     ''' <summary>
     ''' The order matters. The word and chapter tables are filled first because datread copies them
     ''' into the rows. Then data.txt is created with zero counts if it is missing, and the grid is
@@ -5047,8 +5047,8 @@ Public Class Form3
         ' the program was started and on anything in the process that changed it earlier, not on
         ' where the executable is. So data.txt can be looked for and created in different folders
         ' on different runs.
-        str = System.IO.Directory.GetCurrentDirectory
-        Dim filename As String = str + "\data.txt"
+        dirname = System.IO.Directory.GetCurrentDirectory
+        Dim filename As String = dirname + "\data.txt"
         ' Only whether data.txt exists is tested. An existing file is never opened or rewritten
         ' here, whatever it contains.
         If System.IO.File.Exists(filename) Then
